@@ -106,6 +106,7 @@ Public Class Form1
 
             If Int_Occupied <= -1 Then
                 MessageBox.Show("Should be a positive number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                Exit For
             End If
 
             If Str_InputVacant = String.Empty Then
@@ -122,6 +123,7 @@ Public Class Form1
 
             If Int_Vacant <= -1 Then
                 MessageBox.Show("Should be a positive number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                Exit For
             End If
 
             ListBoxOccupied.Items.Add(Int_Occupied)

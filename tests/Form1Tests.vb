@@ -96,6 +96,8 @@ Public Class Form1Tests
     <Theory>
     <InlineData("Please input something", Nothing, "1")>
     <InlineData("Input should be numeric", "many", "1")>
+    <InlineData("Should be a positive number", "-5", "10")>
+    <InlineData("Should be a positive number", "5", "-10")>
     Public Sub RefusedAnswerEndsThePrompts(message As String, occupied As String, vacant As String)
         Using form As Form1 = ShowForm()
             Answer(CType(form.AcceptButton, Button), "3", "1", occupied, vacant)
