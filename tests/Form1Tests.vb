@@ -1,7 +1,8 @@
 ''' <summary>
-''' Runs Form1 as the program shows it. InputBox and MessageBox are modal forms, so a timer finds
-''' each one among the open forms: an InputBox gets the next answer (Nothing presses Cancel), and a
-''' MessageBox's text is kept in Messages before it is closed.
+''' Runs Form1 as the program shows it; Answer presses its AcceptButton (Enter). InputBox and
+''' MessageBox are modal forms, so a timer finds each one among the open forms: an InputBox gets
+''' the next answer (Nothing presses Cancel), and a MessageBox's text is kept in Messages before it
+''' is closed.
 ''' </summary>
 Public Class Form1Tests
 
@@ -14,14 +15,14 @@ Public Class Form1Tests
         Return form
     End Function
 
-    Private Sub Answer(press As Button, ParamArray answers As String())
+    Private Sub Answer(form As Form1, ParamArray answers As String())
         Dim queue As New Queue(Of String)(answers)
         Dim handled As New HashSet(Of Form)
         Using timer As New Timer With {.Interval = 20}
             AddHandler timer.Tick,
                 Sub()
                     For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If open Is press.FindForm() OrElse Not open.Visible OrElse Not handled.Add(open) Then Continue For
+                        If open Is form OrElse Not open.Visible OrElse Not handled.Add(open) Then Continue For
                         Dim box As TextBox = open.Controls.OfType(Of TextBox)().FirstOrDefault()
                         If box Is Nothing Then
                             Messages.Add(CStr(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open)))
@@ -38,7 +39,7 @@ Public Class Form1Tests
                     Next
                 End Sub
             timer.Start()
-            press.PerformClick()
+            CType(form.AcceptButton, Button).PerformClick()
         End Using
         Assert.Empty(queue)
     End Sub
@@ -64,7 +65,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub EnterListsEachFloorAndShowsTotals()
         Using form As Form1 = ShowForm()
-            Answer(CType(form.AcceptButton, Button), "10", "5", "8", "2", "6", "4", "9", "1", "7", "3", "5", "5", "0", "15")
+            Answer(form, "10", "5", "8", "2", "6", "4", "9", "1", "7", "3", "5", "5", "0", "15")
             Assert.Empty(Messages)
             Assert.Equal({"10", "8", "6", "9", "7", "5", "0"}, Items(form, "ListBoxOccupied"))
             Assert.Equal({"5", "2", "4", "1", "3", "5", "15"}, Items(form, "ListBoxVacant"))
@@ -75,12 +76,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub ClearEmptiesTheFormAndTheSums()
         Using form As Form1 = ShowForm()
-            Answer(CType(form.AcceptButton, Button), "3", "1", Nothing, "")
+            Answer(form, "3", "1", Nothing, "")
             CType(form.CancelButton, Button).PerformClick()
             Assert.Empty(Items(form, "ListBoxOccupied"))
             Assert.Empty(Items(form, "ListBoxVacant"))
             Assert.Equal({"", "", "", ""}, Results(form))
-            Answer(CType(form.AcceptButton, Button), "2", "2", Nothing, "")
+            Answer(form, "2", "2", Nothing, "")
             Assert.Equal({"4", "2", "2", "50.0 %"}, Results(form))
         End Using
     End Sub
@@ -100,7 +101,7 @@ Public Class Form1Tests
     <InlineData("Should be a positive number", "5", "-10")>
     Public Sub RefusedAnswerEndsThePrompts(message As String, occupied As String, vacant As String)
         Using form As Form1 = ShowForm()
-            Answer(CType(form.AcceptButton, Button), "3", "1", occupied, vacant)
+            Answer(form, "3", "1", occupied, vacant)
             Assert.Equal({message}, Messages)
             Assert.Equal({"3"}, Items(form, "ListBoxOccupied"))
             Assert.Equal({"4", "3", "1", "75.0 %"}, Results(form))
@@ -110,7 +111,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub NoRoomsLeavesTheResultsEmpty()
         Using form As Form1 = ShowForm()
-            Answer(CType(form.AcceptButton, Button), Enumerable.Repeat("0", 14).ToArray())
+            Answer(form, Enumerable.Repeat("0", 14).ToArray())
             Assert.Equal({"There are no rooms in the inn"}, Messages)
             Assert.Equal({"", "", "", ""}, Results(form))
         End Using
