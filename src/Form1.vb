@@ -97,7 +97,7 @@ Public Class Form1
                 Exit For
             End If
 
-            If Not IsNumeric(Str_InputOccupied) Then
+            If Not Integer.TryParse(Str_InputOccupied, Int_Occupied) Then
                 MessageBox.Show("Input should be numeric", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Exit For
             End If
@@ -114,7 +114,7 @@ Public Class Form1
                 Exit For
             End If
 
-            If Not IsNumeric(Str_InputVacant) Then
+            If Not Integer.TryParse(Str_InputVacant, Int_Vacant) Then
                 MessageBox.Show("Input should be numeric", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Exit For
             End If

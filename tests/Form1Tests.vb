@@ -99,6 +99,7 @@ Public Class Form1Tests
     <InlineData("Input should be numeric", "many", "1")>
     <InlineData("Should be a positive number", "-5", "10")>
     <InlineData("Should be a positive number", "5", "-10")>
+    <InlineData("Input should be numeric", "5", "2.5")>
     Public Sub RefusedAnswerEndsThePrompts(message As String, occupied As String, vacant As String)
         Using form As Form1 = ShowForm()
             Answer(form, "3", "1", occupied, vacant)
