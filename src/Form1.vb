@@ -74,10 +74,6 @@ Public Class Form1
 
         Dim ind As Int32 = 1
 
-        'DECLARE VARIABLES
-
-        Dim Int_Floor As Int32 = 1
-
         'RETRIEVE INPUT DATA
 
         For ind = 1 To 7
