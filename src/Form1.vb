@@ -98,8 +98,6 @@ Public Class Form1
                 Exit For
             End If
 
-            Int_Occupied = Integer.Parse(Str_InputOccupied)
-
             If Int_Occupied <= -1 Then
                 MessageBox.Show("Should be a positive number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Exit For
@@ -114,8 +112,6 @@ Public Class Form1
                 MessageBox.Show("Input should be numeric", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Exit For
             End If
-
-            Int_Vacant = Integer.Parse(Str_InputVacant)
 
             If Int_Vacant <= -1 Then
                 MessageBox.Show("Should be a positive number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
